@@ -9,6 +9,30 @@ Module Web
         listener.Stop()
     End Function
 
+    Private standInPort As Integer
+    Private ReadOnly locations As String = IO.Path.GetTempFileName()
+
+    ' The web sites' stand-in (stubs/WebSites), started once, answering from these location lines.
+    Sub UseStandIn(ParamArray places As String())
+        IO.File.WriteAllLines(locations, places)
+        If standInPort = 0 Then
+            standInPort = FreePort()
+            Dim server As New Threading.Thread(Sub() WebSites.Main({standInPort.ToString(), locations}))
+            server.IsBackground = True
+            server.Start()
+        End If
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", standInPort)
+        ' Waits until the stand-in answers.
+        For tries = 1 To 100
+            Try
+                Call New Net.WebClient().DownloadString("http://ready.test/")
+                Exit For
+            Catch ex As Net.WebException
+                Threading.Thread.Sleep(50)
+            End Try
+        Next
+    End Sub
+
     ' A proxy port where nothing listens: every request fails at once.
     Sub UseNothing()
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", FreePort())
