@@ -227,10 +227,10 @@ Public Class Lookup
     Private Sub getPCUptime()
         Dim sb As String = String.Empty
         ' Example: TickCount = 90061000 gives "1 Day(s), 1h, 1m, 1s".
-        sb += Math.Round(Environment.TickCount / 86400000) & " Day(s), "
-        sb += Math.Round((Environment.TickCount / 3600000) Mod 24) & "h, "
-        sb += Math.Round((Environment.TickCount / 60000) Mod 60) & "m, "
-        sb += Math.Round((Environment.TickCount / 1000) Mod 60) & "s"
+        sb += Math.Floor(Environment.TickCount / 86400000) & " Day(s), "
+        sb += Math.Floor((Environment.TickCount / 3600000) Mod 24) & "h, "
+        sb += Math.Floor((Environment.TickCount / 60000) Mod 60) & "m, "
+        sb += Math.Floor((Environment.TickCount / 1000) Mod 60) & "s"
         lbpcuptime.Text = sb
     End Sub
     ''' <summary>
