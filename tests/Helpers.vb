@@ -1,7 +1,8 @@
-' Test helper: points the program's web requests (WebRequest.DefaultWebProxy) at this machine.
+' Test helpers: point the program's web requests (WebRequest.DefaultWebProxy) at this machine, and
+' reach Lookup's private members.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-Module Web
+Module Helpers
     Function FreePort() As Integer
         Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         listener.Start()
@@ -37,4 +38,8 @@ Module Web
     Sub UseNothing()
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", FreePort())
     End Sub
+
+    Function CallPrivate(form As Lookup, name As String, ParamArray args As Object()) As Object
+        Return GetType(Lookup).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, args)
+    End Function
 End Module
