@@ -17,28 +17,26 @@ Public Class Lookup
             If response.StatusCode = HttpStatusCode.OK Then
                 Dim receiveStream As Stream = response.GetResponseStream
                 Dim readStream As StreamReader = Nothing
-                ' lookupData and flagLocation are filled only in the branch where the response
-                ' declares a character set.
                 If response.CharacterSet = Nothing Then
                     readStream = New StreamReader(receiveStream)
                 Else
                     readStream = New StreamReader(receiveStream, Encoding.GetEncoding(response.CharacterSet))
-                    Dim data = readStream.ReadToEnd()
-                    response.Close()
-                    readStream.Close()
-                    Dim deb, fin As Integer
-                    Dim debText, finText As String
-                    debText = "My IP Country Name:"
-                    finText = "IP Address Lookup Location"
-                    deb = data.IndexOf(debText)
-                    fin = data.IndexOf(finText)
-                    ' Keeps only the text between the two markers; every later extractSubject call
-                    ' searches this slice, not the whole page. Example: deb = 100, marker length
-                    ' 19, fin = 500 gives Substring(119, 381).
-                    lookupData = data.Substring(deb + debText.Length, fin - deb - debText.Length)
-                    ' Must follow the assignment above, since extractSubject reads lookupData.
-                    flagLocation = extractSubject("</font>&nbsp;&nbsp;<img src='", "'><br><strong>My IP Country Continent<")
                 End If
+                Dim data = readStream.ReadToEnd()
+                response.Close()
+                readStream.Close()
+                Dim deb, fin As Integer
+                Dim debText, finText As String
+                debText = "My IP Country Name:"
+                finText = "IP Address Lookup Location"
+                deb = data.IndexOf(debText)
+                fin = data.IndexOf(finText)
+                ' Keeps only the text between the two markers; every later extractSubject call
+                ' searches this slice, not the whole page. Example: deb = 100, marker length
+                ' 19, fin = 500 gives Substring(119, 381).
+                lookupData = data.Substring(deb + debText.Length, fin - deb - debText.Length)
+                ' Must follow the assignment above, since extractSubject reads lookupData.
+                flagLocation = extractSubject("</font>&nbsp;&nbsp;<img src='", "'><br><strong>My IP Country Continent<")
             End If
             'lookup informations
             tbPublicIP.Text = publicIP()

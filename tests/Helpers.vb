@@ -39,6 +39,26 @@ Module Helpers
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", FreePort())
     End Sub
 
+    ' A proxy port of its own that answers the next request with this Content-Type and page.
+    Sub UseOneAnswer(type As String, page As String)
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", CType(listener.LocalEndpoint, Net.IPEndPoint).Port)
+        Dim server As New Threading.Thread(
+            Sub()
+                Using client = listener.AcceptTcpClient(), stream = client.GetStream(),
+                      reader As New IO.StreamReader(stream), writer As New IO.StreamWriter(stream)
+                    Do While reader.ReadLine() <> ""
+                    Loop
+                    writer.Write("HTTP/1.1 200 OK" & vbCrLf & "Content-Type: " & type & vbCrLf & "Content-Length: " &
+                                 Text.Encoding.UTF8.GetByteCount(page) & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & page)
+                End Using
+                listener.Stop()
+            End Sub)
+        server.IsBackground = True
+        server.Start()
+    End Sub
+
     Function CallPrivate(form As Lookup, name As String, ParamArray args As Object()) As Object
         Return GetType(Lookup).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, args)
     End Function

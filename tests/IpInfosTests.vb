@@ -12,6 +12,15 @@ Public Class IpInfosTests
     End Sub
 
     <Fact>
+    Public Sub RunCheckReadsAPageThatDeclaresNoCharacterSet()
+        UseOneAnswer("text/html; charset=", "My IP Country Name: <strong>My IP Address lookup</strong> for <b>198.51.100.7</b> show IP which is yours. IP Address Lookup Location")
+        Using form As New Lookup()
+            form.RunCheckToolStripMenuItem.PerformClick()
+            Assert.Equal("198.51.100.7", form.tbPublicIP.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConnectionCheckShowsYesWhenTheProbeAnswers()
         UseStandIn()
         Using form As New Lookup()
