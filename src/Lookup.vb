@@ -292,16 +292,17 @@ Public Class Lookup
         Dim obj
         Dim collection
         Dim temp
-        ' Has no Try, so a WMI failure leaves the click handler and the audio, graphics and drive
-        ' steps do not run.
-        obj = GetObject("winmgmts:{impersonationLevel=impersonate}!\\.\root\cimv2")
-        collection = obj.ExecQuery("Select * from Win32_BIOS")
-        For Each temp In collection
-            lbbiosname.Text = temp.Name.ToString
-            lbbiosmanufacturer.Text = temp.Manufacturer.ToString
-            lbbiosversion.Text = temp.SMBIOSBIOSVersion.ToString
-            lbbiosnumber.Text = temp.SerialNumber.ToString
-        Next
+        Try
+            obj = GetObject("winmgmts:{impersonationLevel=impersonate}!\\.\root\cimv2")
+            collection = obj.ExecQuery("Select * from Win32_BIOS")
+            For Each temp In collection
+                lbbiosname.Text = temp.Name.ToString
+                lbbiosmanufacturer.Text = temp.Manufacturer.ToString
+                lbbiosversion.Text = temp.SMBIOSBIOSVersion.ToString
+                lbbiosnumber.Text = temp.SerialNumber.ToString
+            Next
+        Catch
+        End Try
     End Sub
     Private Sub graphicsInfo()
         Try

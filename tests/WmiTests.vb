@@ -15,6 +15,15 @@ Public Class WmiTests
                              {form.lbbiosname.Text, form.lbbiosmanufacturer.Text, form.lbbiosversion.Text, form.lbbiosnumber.Text,
                               form.lbGraphicname.Text, form.lbgraphicsize.Text, form.lbaudioname.Text, form.lbaudiomanufacturer.Text})
                 Assert.NotEmpty(form.ListView1.Items)
+                ' A BIOS with no serial number still lets audio, graphics and the drives be filled.
+                IO.File.WriteAllLines(file, {
+                    "Win32_BIOS|Name=Other BIOS|Manufacturer=Other Maker|SMBIOSBIOSVersion=3.0",
+                    "Win32_VideoController|Caption=Other Video|AdapterRAM=1024",
+                    "Win32_SoundDevice|Name=Other Sound|Manufacturer=Other Audio Maker"})
+                form.ListView1.Items.Clear()
+                form.RunCheckToolStripMenuItem.PerformClick()
+                Assert.Equal({"Other BIOS", "Other Video", "Other Sound"}, {form.lbbiosname.Text, form.lbGraphicname.Text, form.lbaudioname.Text})
+                Assert.NotEmpty(form.ListView1.Items)
             End Using
         Finally
             IO.File.WriteAllText(file, kept)
