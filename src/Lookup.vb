@@ -55,13 +55,15 @@ Public Class Lookup
     End Sub
     ''' <summary>
     ''' Returns the text between the first occurrence of left and the first occurrence of right in
-    ''' lookupData; any exception from the search or Substring gives "Not Resolved!".
+    ''' lookupData; a missing left marker or any exception from the search or Substring gives
+    ''' "Not Resolved!".
     ''' </summary>
     Private Function extractSubject(left As String, right As String)
         Try
             Dim d, f As Integer
             d = lookupData.IndexOf(left)
             f = lookupData.IndexOf(right)
+            If d < 0 Then Return "Not Resolved!"
             Return lookupData.Substring(d + left.Length, f - d - left.Length)
         Catch
             Return "Not Resolved!"
@@ -137,6 +139,7 @@ Public Class Lookup
         ' The flag URL is the site root plus flagLocation, so flagLocation has to be relative to
         ' that root.
         Dim bytes As Byte() = wc.DownloadData(ur + flagLocation)
+        wc.Dispose()
         Dim ms As MemoryStream = New MemoryStream(bytes)
         Return Image.FromStream(ms)
     End Function
@@ -273,6 +276,7 @@ Public Class Lookup
                 lbosarchitecture.Text = "32 bit"
             Else
                 lbosarchitecture.Text = "64 bit"
+                value.Close()
             End If
         Catch ex As Exception
             lbosarchitecture.Text = "Not resolved!"
