@@ -65,7 +65,7 @@ Partial Class Lookup
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.lbPCNamegfgf = New System.Windows.Forms.Label()
+        Me.lbPCNameCaption = New System.Windows.Forms.Label()
         Me.gbDrives = New System.Windows.Forms.GroupBox()
         Me.ListView1 = New System.Windows.Forms.ListView()
         Me.ColumnHeaderRank = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
@@ -367,7 +367,7 @@ Partial Class Lookup
         Me.gbPCInfo.Controls.Add(Me.Label11)
         Me.gbPCInfo.Controls.Add(Me.Label10)
         Me.gbPCInfo.Controls.Add(Me.Label1)
-        Me.gbPCInfo.Controls.Add(Me.lbPCNamegfgf)
+        Me.gbPCInfo.Controls.Add(Me.lbPCNameCaption)
         Me.gbPCInfo.Location = New System.Drawing.Point(247, 30)
         Me.gbPCInfo.Name = "gbPCInfo"
         Me.gbPCInfo.Size = New System.Drawing.Size(285, 219)
@@ -606,16 +606,16 @@ Partial Class Lookup
         Me.Label1.TabIndex = 4
         Me.Label1.Text = "User Name:"
         '
-        'lbPCNamegfgf
+        'lbPCNameCaption
         '
-        Me.lbPCNamegfgf.AutoSize = True
-        Me.lbPCNamegfgf.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbPCNamegfgf.ForeColor = System.Drawing.SystemColors.InfoText
-        Me.lbPCNamegfgf.Location = New System.Drawing.Point(6, 19)
-        Me.lbPCNamegfgf.Name = "lbPCNamegfgf"
-        Me.lbPCNamegfgf.Size = New System.Drawing.Size(99, 15)
-        Me.lbPCNamegfgf.TabIndex = 3
-        Me.lbPCNamegfgf.Text = "Computer Name:"
+        Me.lbPCNameCaption.AutoSize = True
+        Me.lbPCNameCaption.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbPCNameCaption.ForeColor = System.Drawing.SystemColors.InfoText
+        Me.lbPCNameCaption.Location = New System.Drawing.Point(6, 19)
+        Me.lbPCNameCaption.Name = "lbPCNameCaption"
+        Me.lbPCNameCaption.Size = New System.Drawing.Size(99, 15)
+        Me.lbPCNameCaption.TabIndex = 3
+        Me.lbPCNameCaption.Text = "Computer Name:"
         '
         'gbDrives
         '
@@ -1260,7 +1260,7 @@ Partial Class Lookup
     Friend WithEvents tbLongtitude As System.Windows.Forms.TextBox
     Friend WithEvents tbLatitude As System.Windows.Forms.TextBox
     Friend WithEvents gbPCInfo As System.Windows.Forms.GroupBox
-    Friend WithEvents lbPCNamegfgf As System.Windows.Forms.Label
+    Friend WithEvents lbPCNameCaption As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label

@@ -259,7 +259,7 @@ Public Class Lookup
     End Function
     Private Sub registryInfo()
         Dim reg As String
-        Dim os As String
+        Dim cpu As String
         Dim value As Object
         Try
             reg = "HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\SYSTEM\BIOS"
@@ -283,12 +283,12 @@ Public Class Lookup
         End Try
         'cpu
         Try
-            os = "HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\SYSTEM\CENTRALPROCESSOR\0"
+            cpu = "HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\SYSTEM\CENTRALPROCESSOR\0"
             ' Removes every pair of spaces, so an odd run of spaces leaves one.
-            lbprocessorname.Text = My.Computer.Registry.GetValue(os, "ProcessorNameString", Nothing).ToString.Replace("  ", "")
-            lbprocessormanufacturer.Text = My.Computer.Registry.GetValue(os, "VendorIdentifier", Nothing).ToString
-            lbprocessoridentifier.Text = My.Computer.Registry.GetValue(os, "Identifier", Nothing).ToString
-            lbprocessorspeed.Text = My.Computer.Registry.GetValue(os, "~MHz", Nothing).ToString + " ~MHz"
+            lbprocessorname.Text = My.Computer.Registry.GetValue(cpu, "ProcessorNameString", Nothing).ToString.Replace("  ", "")
+            lbprocessormanufacturer.Text = My.Computer.Registry.GetValue(cpu, "VendorIdentifier", Nothing).ToString
+            lbprocessoridentifier.Text = My.Computer.Registry.GetValue(cpu, "Identifier", Nothing).ToString
+            lbprocessorspeed.Text = My.Computer.Registry.GetValue(cpu, "~MHz", Nothing).ToString + " ~MHz"
         Catch
         End Try
     End Sub
@@ -331,13 +331,13 @@ Public Class Lookup
         Catch
         End Try
     End Sub
-    Private Sub commands()
+    Private Sub computerInfo()
         lbpcname.Text = My.Computer.Name
         lbusername.Text = Environment.UserName
         lbosarchitecture.Text = Environment.OSVersion.Platform.ToString
-        Dim intputLanguage As System.Windows.Forms.InputLanguage
-        intputLanguage = System.Windows.Forms.InputLanguage.CurrentInputLanguage
-        lbkeyboard.Text = intputLanguage.Culture.TwoLetterISOLanguageName.ToUpper + "(" + intputLanguage.LayoutName + ")"
+        Dim inputLanguage As System.Windows.Forms.InputLanguage
+        inputLanguage = System.Windows.Forms.InputLanguage.CurrentInputLanguage
+        lbkeyboard.Text = inputLanguage.Culture.TwoLetterISOLanguageName.ToUpper + "(" + inputLanguage.LayoutName + ")"
         lbosname.Text = "Windows"
         lbospath.Text = Environ("HOMEDRIVE") + "\"
         lbosversion.Text = Environment.OSVersion.Version.Build
@@ -373,8 +373,8 @@ Public Class Lookup
     Private Sub RunCheckToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RunCheckToolStripMenuItem.Click
         lookup()
         getPCUptime()
-        commands()
-        ' Runs after commands(), so its lbosarchitecture text replaces the platform name set
+        computerInfo()
+        ' Runs after computerInfo(), so its lbosarchitecture text replaces the platform name set
         ' there.
         registryInfo()
         biosInfo()
