@@ -342,8 +342,7 @@ Public Class Lookup
         lbospath.Text = Environ("HOMEDRIVE") + "\"
         lbosversion.Text = Environment.OSVersion.Version.Build
         lbossp.Text = Environment.OSVersion.ServicePack
-        Dim timeZone As System.TimeZone = System.TimeZone.CurrentTimeZone
-        lbtimezone.Text = timeZone.StandardName
+        lbtimezone.Text = System.TimeZone.CurrentTimeZone.StandardName
         lbdisplay.Text = My.Computer.Screen.DeviceName
         lbscreenres.Text = My.Computer.Screen.Bounds.Size.Width.ToString + ":" + My.Computer.Screen.Bounds.Size.Height.ToString
         lbram.Text = convertSize(My.Computer.Info.TotalPhysicalMemory.ToString)
@@ -403,12 +402,9 @@ Public Class Lookup
         End If
     End Sub
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
-        Dim textB, textE As String
-        textB = "Internet checking in "
-        textE = " sec."
         ' Timer2 ticks every 1000 ms. Starting at 16, the first check runs on the 16th tick.
         counter -= 1
-        lbchecker.Text = textB + counter.ToString + textE
+        lbchecker.Text = "Internet checking in " + counter.ToString + " sec."
         If counter = 1 Then
             lbinternet.BackColor = Color.Yellow
             lbinternet.Text = "?"
